@@ -17,9 +17,7 @@ Public Class ShortcutTests
             form.Button1.PerformClick()
             Assert.Equal("Evrovan Tool Mod: Utworzono skrót", LastMessage)
             Assert.False(form.Visible)
-            Dim text = IO.File.ReadAllText(shortcut)
-            Assert.Contains(Application.ExecutablePath, text)
-            Assert.Contains(Application.StartupPath, text)
+            Assert.Equal({"TargetPath=" + Application.ExecutablePath, "WorkingDirectory=" + Application.StartupPath}, IO.File.ReadAllLines(shortcut))
         Finally
             IO.File.Delete(shortcut)
             If made Then IO.Directory.Delete(desktop)
