@@ -1,5 +1,5 @@
 Public Class OptionsDialogTests
-    Implements IDisposable
+    Inherits FormTest
 
     <Fact>
     Public Sub OpeningShowsEveryKeyTheIniHolds()
@@ -89,9 +89,5 @@ Public Class OptionsDialogTests
         options.Button2.PerformClick()
         Assert.False(options.Visible)
         Assert.Equal({"[OVERRIDES]", "GAME.bloodDetail=2"}, IO.File.ReadAllLines(IniPath))
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        CloseForms()
     End Sub
 End Class

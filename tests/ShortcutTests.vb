@@ -1,5 +1,5 @@
 Public Class ShortcutTests
-    Implements IDisposable
+    Inherits FormTest
 
     <Fact>
     Public Sub StworzPutsAShortcutToTheProgramOnTheDesktop()
@@ -22,9 +22,5 @@ Public Class ShortcutTests
             IO.File.Delete(shortcut)
             If made Then IO.Directory.Delete(desktop)
         End Try
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        CloseForms()
     End Sub
 End Class

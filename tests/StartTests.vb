@@ -1,5 +1,5 @@
 Public Class StartTests
-    Implements IDisposable
+    Inherits FormTest
 
     <Fact>
     Public Sub MainFormIsForm1AndOpcjeShowsTheOptionsFromTheIni()
@@ -25,9 +25,5 @@ Public Class StartTests
         timer.Start()
         ZalbeTo.My.Application.Run(New String() {})
         If failure IsNot Nothing Then Throw failure
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        CloseForms()
     End Sub
 End Class

@@ -41,6 +41,15 @@ Friend Module Steps
         For Each form As Form In Application.OpenForms.Cast(Of Form).ToArray()
             form.Close()
         Next
-        IO.File.Delete(IniPath)
     End Sub
 End Module
+
+' Each test leaves no form open and no INI behind.
+Public MustInherit Class FormTest
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseForms()
+        IO.File.Delete(IniPath)
+    End Sub
+End Class
