@@ -12,8 +12,7 @@ Public Class StartTests
                 Try
                     failure = Nothing
                     Assert.Same(ZalbeTo.My.Forms.Form1, Application.OpenForms.Cast(Of Form).Single())
-                    ZalbeTo.My.Forms.Form1.Button1.PerformClick()
-                    Dim options = ZalbeTo.My.Forms.Form2
+                    Dim options = OpenOptions()
                     Assert.True(options.Visible)
                     Assert.True(options.CheckBox2.Checked)
                     Assert.Equal("minimalne", options.TextBox9.Text)
