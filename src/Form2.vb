@@ -5,22 +5,22 @@ Public Class Form2
     ''' </summary>
     Private Sub TextBox12_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox12.TextChanged, CheckBox28.CheckedChanged, RadioButton2.CheckedChanged, RadioButton1.CheckedChanged
 
-        If TextBox12.Text = "" Then
+        If Not IsNumeric(TextBox12.Text) Then
 
         Else
             If CheckBox28.Checked = True Then
                 ' For 16:10 the height is 5/8 of the width, e.g. 1680 * 0.625 = 1050. Str prefixes
                 ' non-negative numbers with a space.
-                TextBox13.Text = Str(Int(TextBox12.Text) * (0.625))
+                TextBox13.Text = Str(Int(Int(TextBox12.Text) * (0.625)))
             End If
 
             If RadioButton2.Checked = True Then
                 ' For 4:3 the height is 3/4 of the width, e.g. 640 * 0.75 = 480.
-                TextBox13.Text = Str(Int(TextBox12.Text) * (0.75))
+                TextBox13.Text = Str(Int(Int(TextBox12.Text) * (0.75)))
             End If
             If RadioButton1.Checked = True Then
                 ' For 16:9 the height is 9/16 of the width, e.g. 1920 * 0.5625 = 1080.
-                TextBox13.Text = Str(Int(TextBox12.Text) * (0.5625))
+                TextBox13.Text = Str(Int(Int(TextBox12.Text) * (0.5625)))
             End If
         End If
         CheckBox1.Checked = True

@@ -61,6 +61,8 @@ Public Class OptionsDialogTests
         Assert.Equal(" 1260", options.TextBox13.Text)
         options.TextBox12.Text = ""
         Assert.Equal(" 1260", options.TextBox13.Text)
+        options.TextBox12.Text = "1680x"
+        Assert.Equal(" 1260", options.TextBox13.Text)
     End Sub
 
     <Fact>
