@@ -25,7 +25,7 @@ Partial Class Form2
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form2))
         Me.RadioButton1 = New System.Windows.Forms.RadioButton()
         Me.RadioButton2 = New System.Windows.Forms.RadioButton()
-        Me.CheckBox28 = New System.Windows.Forms.RadioButton()
+        Me.RadioButton3 = New System.Windows.Forms.RadioButton()
         Me.CheckBox1 = New System.Windows.Forms.CheckBox()
         Me.TextBox12 = New System.Windows.Forms.TextBox()
         Me.TextBox13 = New System.Windows.Forms.TextBox()
@@ -81,16 +81,16 @@ Partial Class Form2
         Me.RadioButton2.Text = "4:3"
         Me.RadioButton2.UseVisualStyleBackColor = True
         '
-        'CheckBox28
+        'RadioButton3
         '
-        Me.CheckBox28.AutoSize = True
-        Me.CheckBox28.Location = New System.Drawing.Point(12, 209)
-        Me.CheckBox28.Name = "CheckBox28"
-        Me.CheckBox28.Size = New System.Drawing.Size(52, 17)
-        Me.CheckBox28.TabIndex = 20
-        Me.CheckBox28.TabStop = True
-        Me.CheckBox28.Text = "16:10"
-        Me.CheckBox28.UseVisualStyleBackColor = True
+        Me.RadioButton3.AutoSize = True
+        Me.RadioButton3.Location = New System.Drawing.Point(12, 209)
+        Me.RadioButton3.Name = "RadioButton3"
+        Me.RadioButton3.Size = New System.Drawing.Size(52, 17)
+        Me.RadioButton3.TabIndex = 20
+        Me.RadioButton3.TabStop = True
+        Me.RadioButton3.Text = "16:10"
+        Me.RadioButton3.UseVisualStyleBackColor = True
         '
         'CheckBox1
         '
@@ -412,7 +412,7 @@ Partial Class Form2
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.RadioButton1)
         Me.Controls.Add(Me.RadioButton2)
-        Me.Controls.Add(Me.CheckBox28)
+        Me.Controls.Add(Me.RadioButton3)
         Me.Controls.Add(Me.CheckBox1)
         Me.Controls.Add(Me.TextBox12)
         Me.Controls.Add(Me.TextBox13)
@@ -424,7 +424,7 @@ Partial Class Form2
     End Sub
     Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
     Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
-    Friend WithEvents CheckBox28 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
     Friend WithEvents TextBox12 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox13 As System.Windows.Forms.TextBox

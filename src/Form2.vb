@@ -3,12 +3,12 @@ Public Class Form2
     ''' This also runs when an aspect-ratio radio button changes, so switching the ratio recomputes
     ''' the height. Any change, even an empty width, ticks CheckBox1 so the resolution is saved.
     ''' </summary>
-    Private Sub TextBox12_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox12.TextChanged, CheckBox28.CheckedChanged, RadioButton2.CheckedChanged, RadioButton1.CheckedChanged
+    Private Sub TextBox12_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox12.TextChanged, RadioButton3.CheckedChanged, RadioButton2.CheckedChanged, RadioButton1.CheckedChanged
 
         If Not IsNumeric(TextBox12.Text) Then
 
         Else
-            If CheckBox28.Checked = True Then
+            If RadioButton3.Checked = True Then
                 ' For 16:10 the height is 5/8 of the width, e.g. 1680 * 0.625 = 1050. Str prefixes
                 ' non-negative numbers with a space.
                 TextBox13.Text = Str(Int(Int(TextBox12.Text) * (0.625)))

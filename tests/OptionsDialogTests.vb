@@ -51,7 +51,7 @@ Public Class OptionsDialogTests
                      {options.TextBox9.Text, options.TextBox11.Text, options.TextBox19.Text, options.TextBox23.Text, options.TextBox24.Text, options.TextBox25.Text})
         Assert.True(options.CheckBox17.Checked And options.CheckBox13.Checked And options.CheckBox14.Checked And options.CheckBox21.Checked And options.CheckBox22.Checked And options.CheckBox23.Checked)
 
-        options.CheckBox28.Checked = True
+        options.RadioButton3.Checked = True
         options.TextBox12.Text = "1680"
         Assert.Equal(" 1050", options.TextBox13.Text)
         Assert.True(options.CheckBox1.Checked)
