@@ -27,18 +27,18 @@ Public Class Form2
 
 
     End Sub
-    Private Sub HScrollBar10_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles HScrollBar10.ValueChanged
+    Private Sub HScrollBar10_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles HScrollBar10.ValueChanged
         If Int(HScrollBar10.Value) = 0 Then TextBox23.Text = "NIE"
         If Int(HScrollBar10.Value) = 1 Then TextBox23.Text = "TAK"
         CheckBox21.Checked = True
     End Sub
 
-    Private Sub HScrollBar11_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles HScrollBar11.ValueChanged
+    Private Sub HScrollBar11_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles HScrollBar11.ValueChanged
         TextBox24.Text = Str(HScrollBar11.Value)
         CheckBox22.Checked = True
     End Sub
 
-    Private Sub HScrollBar12_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles HScrollBar12.ValueChanged
+    Private Sub HScrollBar12_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles HScrollBar12.ValueChanged
         TextBox25.Text = Str(HScrollBar12.Value)
         CheckBox23.Checked = True
     End Sub
@@ -55,7 +55,7 @@ Public Class Form2
         If Int(HScrollBar1.Value) = 3 Then TextBox9.Text = "wysokie"
     End Sub
 
-    Private Sub HScrollBar2_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles HScrollBar2.ValueChanged
+    Private Sub HScrollBar2_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles HScrollBar2.ValueChanged
         Dim x
         ' Slider positions 0..14 show as 20 %..300 %, e.g. 4 -> 5 * 20 = 100 %. The raw position
         ' is saved, not the percentage.
@@ -65,7 +65,7 @@ Public Class Form2
         CheckBox13.Checked = True
     End Sub
 
-    Private Sub HScrollBar5_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles HScrollBar5.ValueChanged
+    Private Sub HScrollBar5_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles HScrollBar5.ValueChanged
         If Int(HScrollBar5.Value) = 0 Then TextBox19.Text = "16"
         If Int(HScrollBar5.Value) = 1 Then TextBox19.Text = "32"
         CheckBox14.Checked = True
