@@ -11,16 +11,16 @@ Public Class Form2
             If RadioButton3.Checked = True Then
                 ' For 16:10 the height is 5/8 of the width, e.g. 1680 * 0.625 = 1050. Str prefixes
                 ' non-negative numbers with a space.
-                TextBox13.Text = Str(Int(Int(TextBox12.Text) * (0.625)))
+                TextBox13.Text = Str(Int(Int(TextBox12.Text) * 0.625))
             End If
 
             If RadioButton2.Checked = True Then
                 ' For 4:3 the height is 3/4 of the width, e.g. 640 * 0.75 = 480.
-                TextBox13.Text = Str(Int(Int(TextBox12.Text) * (0.75)))
+                TextBox13.Text = Str(Int(Int(TextBox12.Text) * 0.75))
             End If
             If RadioButton1.Checked = True Then
                 ' For 16:9 the height is 9/16 of the width, e.g. 1920 * 0.5625 = 1080.
-                TextBox13.Text = Str(Int(Int(TextBox12.Text) * (0.5625)))
+                TextBox13.Text = Str(Int(Int(TextBox12.Text) * 0.5625))
             End If
         End If
         CheckBox1.Checked = True
@@ -28,8 +28,8 @@ Public Class Form2
 
     End Sub
     Private Sub HScrollBar10_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles HScrollBar10.ValueChanged
-        If Int(HScrollBar10.Value) = 0 Then TextBox23.Text = "NIE"
-        If Int(HScrollBar10.Value) = 1 Then TextBox23.Text = "TAK"
+        If HScrollBar10.Value = 0 Then TextBox23.Text = "NIE"
+        If HScrollBar10.Value = 1 Then TextBox23.Text = "TAK"
         CheckBox21.Checked = True
     End Sub
 
@@ -49,25 +49,22 @@ Public Class Form2
     ''' </summary>
     Private Sub HScrollBar1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HScrollBar1.ValueChanged
         CheckBox17.Checked = True
-        If Int(HScrollBar1.Value) = 0 Then TextBox9.Text = "wyłączone"
-        If Int(HScrollBar1.Value) = 1 Then TextBox9.Text = "minimalne"
-        If Int(HScrollBar1.Value) = 2 Then TextBox9.Text = "średnie"
-        If Int(HScrollBar1.Value) = 3 Then TextBox9.Text = "wysokie"
+        If HScrollBar1.Value = 0 Then TextBox9.Text = "wyłączone"
+        If HScrollBar1.Value = 1 Then TextBox9.Text = "minimalne"
+        If HScrollBar1.Value = 2 Then TextBox9.Text = "średnie"
+        If HScrollBar1.Value = 3 Then TextBox9.Text = "wysokie"
     End Sub
 
     Private Sub HScrollBar2_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles HScrollBar2.ValueChanged
-        Dim x
         ' Slider positions 0..14 show as 20 %..300 %, e.g. 4 -> 5 * 20 = 100 %. The raw position
         ' is saved, not the percentage.
-        x = Int(HScrollBar2.Value) + 1
-
-        TextBox11.Text = Str(x * 20) + " %"
+        TextBox11.Text = Str((HScrollBar2.Value + 1) * 20) + " %"
         CheckBox13.Checked = True
     End Sub
 
     Private Sub HScrollBar5_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles HScrollBar5.ValueChanged
-        If Int(HScrollBar5.Value) = 0 Then TextBox19.Text = "16"
-        If Int(HScrollBar5.Value) = 1 Then TextBox19.Text = "32"
+        If HScrollBar5.Value = 0 Then TextBox19.Text = "16"
+        If HScrollBar5.Value = 1 Then TextBox19.Text = "32"
         CheckBox14.Checked = True
     End Sub
 
@@ -136,7 +133,7 @@ Public Class Form2
         If Int(Form1.objResult.ToString) <> -1 Then
             CheckBox14.Checked = True
             ' Only a stored 32 selects position 1. Every other value present maps to 16-bit.
-            If Form1.objResult.ToString = CDbl(32) Then
+            If Form1.objResult.ToString = 32 Then
                 HScrollBar5.Value = 1
             Else
                 HScrollBar5.Value = 0
