@@ -258,13 +258,11 @@ Public Class Form2
             w = "VIDEO.zVidResFullscreenX"
             z = TextBox12.Text
             Form1.WritePrivateProfileString(x, w, z, Application.StartupPath + "\" + Form1.nazwa + ".ini")
-            TextBox12.Text = z
 
             x = "OVERRIDES"
             w = "VIDEO.zVidResFullscreenY"
             z = TextBox13.Text
             Form1.WritePrivateProfileString(x, w, z, Application.StartupPath + "\" + Form1.nazwa + ".ini")
-            TextBox13.Text = z
         End If
         ' Music is always written, as 1 or 0, whatever it was before.
         If CheckBox2.Checked Then
